@@ -623,7 +623,7 @@ Partial Class hosts_folder
         Response.Redirect("/hosts/viewpermissions.aspx")
     End Sub
 
-    Sub OpenDocument()
+    Sub OpenDocument(sender As Object, e As EventArgs)
 
         Dim words As String() = hiddenDocumentProperties.Value.ToString().Split(New Char() {"¿"c})
         Dim DocumentName As String = words(0)
@@ -635,7 +635,7 @@ Partial Class hosts_folder
 
     End Sub
 
-    Sub DownloadDocument()
+    Sub DownloadDocument(sender As Object, e As EventArgs)
 
         Dim dt As DataTable = New DataTable
         Dim DocumentID As String = Session("DocumentID")

@@ -77,7 +77,7 @@ Namespace ASP
             End If
         End Function
 
-        Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 ' Invoke is passed Nothing as the target because the helpers are static methods.
                 ' The array is handed over as their argument list unchanged.
