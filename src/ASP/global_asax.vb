@@ -1,0 +1,10 @@
+Namespace ASP
+
+    ''' <summary>
+    ''' The application class that the page's ApplicationInstance property casts to.
+    ''' </summary>
+    Public Class global_asax
+        Inherits System.Web.HttpApplication
+    End Class
+
+End Namespace
