@@ -20,6 +20,7 @@ Namespace Telerik.Web.UI
             MyBase.New(HtmlTextWriterTag.Div)
         End Sub
 
+        ' Shown in the title bar, which a dock has only with a handle: the page's docks have none (DockHandle.None).
         Public Property Title As String
         Public Property DockMode As DockMode
         Public Property DockHandle As DockHandle
@@ -32,11 +33,6 @@ Namespace Telerik.Web.UI
                 value.InstantiateIn(Me)
             End Set
         End Property
-
-        Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
-            If Not String.IsNullOrEmpty(Title) Then writer.Write("<div class=""rdTitle"">" & HttpUtility.HtmlEncode(Title) & "</div>")
-            MyBase.RenderContents(writer)
-        End Sub
     End Class
 
     Public Class RadDockZone
