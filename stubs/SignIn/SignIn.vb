@@ -1,4 +1,5 @@
-' Stand-in for the product's sign-in and its hosts navigation tree, which fill the session that the folder page reads.
+' Stand-in for the product's sign-in and its hosts navigation tree, which fill the session that the folder page reads,
+' and for the product's main page, which it answers with: the page in a frame, and the page's editor windows over it.
 ' GET /signin.aspx?UserID=n&HostID=m[&ReturnUrl=...][&session key=value...]
 Imports System.Web
 Imports System.Web.SessionState
@@ -13,6 +14,32 @@ Public Class SignIn
         {"HostsLoadOnDemand", "False"}, {"ImpersonatingUser", ""}, {"AllowDocuments", "True"},
         {"RecordSessions", "False"}, {"HostsTabPermissions", "True"}, {"UserCultureInfo", ""},
         {"CultureInfo", "en-US"}, {"ShowPasswordListIDs", "False"}}
+
+    ' The main page: the ReturnUrl in a frame that fills the window, and openMyRadWindow, which the page calls as
+    ' top.openMyRadWindow(url, width, height) to show url in a window of that size over the frame until it is closed.
+    Private Const MainPage As String = "<!DOCTYPE html>
+<html><head><title>Main page</title>
+<style>
+html, body, #page { margin: 0; width: 100%; height: 100%; border: 0; display: block; }
+.window { position: fixed; top: 40px; left: 50%; transform: translateX(-50%); background: #fff; border: 1px solid #888; }
+.window a { display: block; text-align: right; padding: 4px 8px; }
+.window iframe { display: block; border: 0; }
+</style>
+<script>
+function openMyRadWindow(url, width, height) {
+    var box = document.createElement('div'), close = document.createElement('a'), frame = document.createElement('iframe');
+    box.className = 'window';
+    close.href = '#';
+    close.textContent = 'Close';
+    close.onclick = function () { box.remove(); return false; };
+    frame.src = url;
+    frame.width = width;
+    frame.height = height;
+    box.append(close, frame);
+    document.body.append(box);
+}
+</script></head>
+<body><iframe id=""page"" src=""{ReturnUrl}""></iframe></body></html>"
 
     Public ReadOnly Property IsReusable As Boolean Implements IHttpHandler.IsReusable
         Get
@@ -40,7 +67,7 @@ Public Class SignIn
         context.Session("RemoteSiteLicensesExpired") = "True"
         context.Session("SiteURL") = Request.Url.GetLeftPart(UriPartial.Authority)
 
-        context.Response.Redirect(If(Request.QueryString("ReturnUrl"), "/hosts/folder.aspx"), False)
+        context.Response.Write(MainPage.Replace("{ReturnUrl}", HttpUtility.HtmlAttributeEncode(If(Request.QueryString("ReturnUrl"), "/hosts/folder.aspx"))))
     End Sub
 
 End Class
