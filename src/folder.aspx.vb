@@ -369,7 +369,7 @@ Partial Class hosts_folder
         End While
     End Sub
 
-    Private Sub RadGrid2_Init(sender As Object, e As EventArgs) Handles RadGrid1.Init
+    Private Sub RadGrid2_Init(sender As Object, e As EventArgs) Handles RadGrid2.Init
         Dim filterMenu As GridFilterMenu = RadGrid2.FilterMenu
         Dim i As Integer = 0
         While i < filterMenu.Items.Count
