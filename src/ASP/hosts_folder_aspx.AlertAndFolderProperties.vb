@@ -9,7 +9,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control31() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         ' A LiteralControl writes its text without encoding, so line breaks, indentation and any
         ' markup here reach the browser exactly as written.
@@ -19,7 +18,7 @@ Partial Public Class hosts_folder_aspx
             "expired prevent access to multiple features on this page." & vbCrLf &
             "            ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 11971, 151, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 11971, 151, True})
         __BuildControl__control31 = __ctrl
     End Function
 
@@ -30,7 +29,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSubscriptionAlert() As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __parent As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __parent = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         ' The field is assigned first so page code can reach the div through SubscriptionAlert. To
@@ -60,7 +58,7 @@ Partial Public Class hosts_folder_aspx
         __ctrl3 = __BuildControl__control31()
         __accessor.AddParsedSubObject(__ctrl3)
 
-        Me.__PageInspector_SetTraceData(New Object() {__parent, __parser, 11730, 398, False})
+        Me.__PageInspector_SetTraceData(New Object() {__parent, Nothing, 11730, 398, False})
 
         __BuildControlSubscriptionAlert = __parent
     End Function
@@ -72,14 +70,13 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control32() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
             "                           " & vbCrLf &
             "                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 12128, 47, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 12128, 47, True})
         __BuildControl__control32 = __ctrl
     End Function
 
@@ -90,7 +87,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control33() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
@@ -98,20 +94,19 @@ Partial Public Class hosts_folder_aspx
             "                        <tr>" & vbCrLf &
             "                            ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 12274, 110, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 12274, 110, True})
         __BuildControl__control33 = __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control34() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
             "                                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 12452, 34, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 12452, 34, True})
         __BuildControl__control34 = __ctrl
     End Function
 
@@ -122,14 +117,13 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control37() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
             "                                            ")
 
         __ctrl.TemplateControl = Me
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 13036, 46, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 13036, 46, True})
         __BuildControl__control37 = __ctrl
     End Function
 
@@ -141,7 +135,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control38() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
@@ -160,7 +153,7 @@ Partial Public Class hosts_folder_aspx
             "                                                                 <td style=""height:" &
             " 20px; width: 135px;"">")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 13159, 643, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 13159, 643, True})
         __BuildControl__control38 = __ctrl
     End Function
 
@@ -171,7 +164,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel12() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Label12 = __ctrl
@@ -179,7 +171,7 @@ Partial Public Class hosts_folder_aspx
         __ctrl.ID = "Label12"
         __ctrl.Text = "Site Location"
         __ctrl.ForeColor = System.Drawing.Color.Black
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 13802, 90, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 13802, 90, False})
         __BuildControlLabel12 = __ctrl
     End Function
 
@@ -190,7 +182,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control39() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             " : </td>" & vbCrLf &
@@ -198,7 +189,7 @@ Partial Public Class hosts_folder_aspx
             "20px;"">" & vbCrLf &
             "                                                                     ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 13892, 171, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 13892, 171, True})
         __BuildControl__control39 = __ctrl
     End Function
 
@@ -208,7 +199,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSitesImage() As System.Web.UI.WebControls.ImageButton
         Dim __ctrl As System.Web.UI.WebControls.ImageButton
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.ImageButton
         Me.SitesImage = __ctrl
@@ -224,7 +214,7 @@ Partial Public Class hosts_folder_aspx
         ' the text.
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-top: 3p" &
         "x;")
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 14063, 141, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 14063, 141, False})
         __BuildControlSitesImage = __ctrl
     End Function
 
@@ -234,13 +224,12 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control40() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "&nbsp;" & vbCrLf &
             "                                                                     ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 14204, 77, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 14204, 77, True})
         __BuildControl__control40 = __ctrl
     End Function
 
@@ -250,13 +239,12 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSiteLocation() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.SiteLocation = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "SiteLocation"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 14281, 56, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 14281, 56, False})
         __BuildControlSiteLocation = __ctrl
     End Function
 
@@ -268,7 +256,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control41() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
@@ -278,14 +265,13 @@ Partial Public Class hosts_folder_aspx
             "                                                                <td style=""height:" &
             " 20px; min-width: 135px; vertical-align: top;"">")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 14337, 335, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 14337, 335, True})
         __BuildControl__control41 = __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel1() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Label1 = __ctrl
@@ -293,7 +279,7 @@ Partial Public Class hosts_folder_aspx
         __ctrl.ID = "Label1"
         __ctrl.Text = "Folder Name"
         __ctrl.ForeColor = System.Drawing.Color.Black
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 14672, 87, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 14672, 87, False})
         __BuildControlLabel1 = __ctrl
     End Function
 
@@ -304,7 +290,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control42() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             " : " & vbCrLf &
@@ -313,7 +298,7 @@ Partial Public Class hosts_folder_aspx
             " 20px; vertical-align: top;"">" & vbCrLf &
             "                                                                    ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 14759, 257, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 14759, 257, True})
         __BuildControl__control42 = __ctrl
     End Function
 
@@ -324,13 +309,12 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlHostName() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.HostName = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "HostName"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 15016, 52, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 15016, 52, False})
         __BuildControlHostName = __ctrl
     End Function
 
@@ -341,14 +325,13 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control43() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
             "                                                                    &nbsp;" & vbCrLf &
             "                                                                    ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 15068, 146, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 15068, 146, True})
         __BuildControl__control43 = __ctrl
     End Function
 
@@ -359,20 +342,18 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlDescription() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Description = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "Description"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 15214, 55, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 15214, 55, False})
         __BuildControlDescription = __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control44() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
@@ -382,7 +363,7 @@ Partial Public Class hosts_folder_aspx
             "                                                                <td style=""height:" &
             " 20px; min-width: 135px; vertical-align: top;"">")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 15269, 335, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 15269, 335, True})
         __BuildControl__control44 = __ctrl
     End Function
 
@@ -393,7 +374,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel2() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Label2 = __ctrl
@@ -401,7 +381,7 @@ Partial Public Class hosts_folder_aspx
         __ctrl.ID = "Label2"
         __ctrl.Text = "Permalink"
         __ctrl.ForeColor = System.Drawing.Color.Black
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 15604, 85, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 15604, 85, False})
         __BuildControlLabel2 = __ctrl
     End Function
 
@@ -412,7 +392,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control45() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             " : " & vbCrLf &
@@ -424,7 +403,7 @@ Partial Public Class hosts_folder_aspx
             "                                                                        <tr>" & vbCrLf &
             "                                                                            <td>")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 15689, 456, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 15689, 456, True})
         __BuildControl__control45 = __ctrl
     End Function
 
@@ -435,13 +414,12 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlPermalink() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Permalink = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "Permalink"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 16145, 53, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 16145, 53, False})
         __BuildControlPermalink = __ctrl
     End Function
 
@@ -452,14 +430,13 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control46() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "</td>" & vbCrLf &
             "                                                                            <td><div s" &
             "tyle=""margin-left: 20px; margin-top: 3px;"">")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 16198, 136, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 16198, 136, True})
         __BuildControl__control46 = __ctrl
     End Function
 
@@ -470,7 +447,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControld_clip_button() As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __parent As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __parent = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         ' Assigning the field gives page code access to the div under the name d_clip_button, the
@@ -478,7 +454,7 @@ Partial Public Class hosts_folder_aspx
         Me.d_clip_button = __parent
         CType(__parent, System.Web.UI.IAttributeAccessor).SetAttribute("class", "multiple")
         __parent.ID = "d_clip_button"
-        Me.__PageInspector_SetTraceData(New Object() {__parent, __parser, 16334, 62, False})
+        Me.__PageInspector_SetTraceData(New Object() {__parent, Nothing, 16334, 62, False})
 
         __BuildControld_clip_button = __parent
     End Function
@@ -491,7 +467,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control47() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "</div></td>" & vbCrLf &
@@ -503,7 +478,7 @@ Partial Public Class hosts_folder_aspx
             "                                                                <td style=""height: " &
             "20px; width: 135px; vertical-align: top;"">")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 16396, 499, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 16396, 499, True})
         __BuildControl__control47 = __ctrl
     End Function
 
@@ -513,7 +488,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel5() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Label5 = __ctrl
@@ -521,14 +495,13 @@ Partial Public Class hosts_folder_aspx
         __ctrl.ID = "Label5"
         __ctrl.Text = "Permission Model"
         __ctrl.ForeColor = System.Drawing.Color.Black
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 16895, 92, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 16895, 92, False})
         __BuildControlLabel5 = __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control48() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             " : " & vbCrLf &
@@ -537,7 +510,7 @@ Partial Public Class hosts_folder_aspx
             " 20px; vertical-align: top;"">" & vbCrLf &
             "                                                                    ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 16987, 257, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 16987, 257, True})
         __BuildControl__control48 = __ctrl
     End Function
 
@@ -547,7 +520,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlPermissionModelImage() As System.Web.UI.WebControls.ImageButton
         Dim __ctrl As System.Web.UI.WebControls.ImageButton
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.ImageButton
         Me.PermissionModelImage = __ctrl
@@ -559,7 +531,7 @@ Partial Public Class hosts_folder_aspx
         ' AbsBottom lines the icon's lower edge up with the lowest element on the line, so it sits
         ' level with the permission model text after it.
         __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.AbsBottom
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 17244, 140, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 17244, 140, False})
         __BuildControlPermissionModelImage = __ctrl
     End Function
 
@@ -569,13 +541,12 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control49() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "&nbsp;" & vbCrLf &
             "                                                                    ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 17384, 76, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 17384, 76, True})
         __BuildControl__control49 = __ctrl
     End Function
 
@@ -585,13 +556,12 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlPermissionModel() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.PermissionModel = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "PermissionModel"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 17460, 59, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 17460, 59, False})
         __BuildControlPermissionModel = __ctrl
     End Function
 
@@ -603,7 +573,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control50() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
@@ -626,7 +595,7 @@ Partial Public Class hosts_folder_aspx
             "le=""height: 20px; width: 160px; vertical-align: top;"">" & vbCrLf &
             "                                                                                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 17519, 1026, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 17519, 1026, True})
         __BuildControl__control50 = __ctrl
     End Function
 
@@ -636,7 +605,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel13() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Label13 = __ctrl
@@ -644,14 +612,13 @@ Partial Public Class hosts_folder_aspx
         __ctrl.ID = "Label13"
         __ctrl.Text = "Host Name or Title Match"
         __ctrl.ForeColor = System.Drawing.Color.Black
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 18545, 101, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 18545, 101, False})
         __BuildControlLabel13 = __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control51() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             vbCrLf &
@@ -661,7 +628,7 @@ Partial Public Class hosts_folder_aspx
             "=""height: 20px; vertical-align: top;"">" & vbCrLf &
             "                                                                                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 18646, 296, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 18646, 296, True})
         __BuildControl__control51 = __ctrl
     End Function
 
@@ -671,13 +638,12 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlHostNameMatch() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.HostNameMatch = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "HostNameMatch"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 18942, 57, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 18942, 57, False})
         __BuildControlHostNameMatch = __ctrl
     End Function
 
@@ -688,7 +654,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control52() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
@@ -699,14 +664,13 @@ Partial Public Class hosts_folder_aspx
             "le=""height: 20px; width: 160px; vertical-align: top;"">" & vbCrLf &
             "                                                                                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 18999, 461, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 18999, 461, True})
         __BuildControl__control52 = __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel14() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Label14 = __ctrl
@@ -714,14 +678,13 @@ Partial Public Class hosts_folder_aspx
         __ctrl.ID = "Label14"
         __ctrl.Text = "Host Type"
         __ctrl.ForeColor = System.Drawing.Color.Black
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 19460, 86, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 19460, 86, False})
         __BuildControlLabel14 = __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control53() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             vbCrLf &
@@ -731,7 +694,7 @@ Partial Public Class hosts_folder_aspx
             "=""height: 20px; vertical-align: top;"">" & vbCrLf &
             "                                                                                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 19546, 374, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 19546, 374, True})
         __BuildControl__control53 = __ctrl
     End Function
 
@@ -741,13 +704,12 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlHostType() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.HostType = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "HostType"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 19920, 52, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 19920, 52, False})
         __BuildControlHostType = __ctrl
     End Function
 
@@ -759,7 +721,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control54() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
@@ -778,7 +739,7 @@ Partial Public Class hosts_folder_aspx
             "le=""height: 20px; width: 120px; vertical-align: top;"">" & vbCrLf &
             "                                                                                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 19972, 947, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 19972, 947, True})
         __BuildControl__control54 = __ctrl
     End Function
 
@@ -788,7 +749,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel17() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Label17 = __ctrl
@@ -796,14 +756,13 @@ Partial Public Class hosts_folder_aspx
         __ctrl.ID = "Label17"
         __ctrl.Text = "Tag Match"
         __ctrl.ForeColor = System.Drawing.Color.Black
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 20919, 86, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 20919, 86, False})
         __BuildControlLabel17 = __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control55() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             vbCrLf &
@@ -813,7 +772,7 @@ Partial Public Class hosts_folder_aspx
             "=""height: 20px; vertical-align: top;"">" & vbCrLf &
             "                                                                                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 21005, 374, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 21005, 374, True})
         __BuildControl__control55 = __ctrl
     End Function
 
@@ -823,13 +782,12 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTagMatch() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.TagMatch = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "TagMatch"
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 21379, 52, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 21379, 52, False})
         __BuildControlTagMatch = __ctrl
     End Function
 
@@ -840,7 +798,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control56() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.LiteralControl(
             "" & vbCrLf &
@@ -850,7 +807,7 @@ Partial Public Class hosts_folder_aspx
             "le=""height: 20px; width: 120px; vertical-align: top;"">" & vbCrLf &
             "                                                                                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 21431, 378, True})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 21431, 378, True})
         __BuildControl__control56 = __ctrl
     End Function
 
@@ -860,7 +817,6 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel18() As System.Web.UI.WebControls.Label
         Dim __ctrl As System.Web.UI.WebControls.Label
-        Dim __parser As System.Web.UI.ControlBuilder = Nothing
 
         __ctrl = New System.Web.UI.WebControls.Label
         Me.Label18 = __ctrl
@@ -868,7 +824,7 @@ Partial Public Class hosts_folder_aspx
         __ctrl.ID = "Label18"
         __ctrl.Text = "Database Server"
         __ctrl.ForeColor = System.Drawing.Color.Black
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, __parser, 21809, 92, False})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 21809, 92, False})
         __BuildControlLabel18 = __ctrl
     End Function
 

@@ -15,7 +15,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlDocumentsDock() As Telerik.Web.UI.RadDock
         Dim ctrl As Telerik.Web.UI.RadDock
-        Dim result As Telerik.Web.UI.RadDock
         ctrl = New Telerik.Web.UI.RadDock()
         Me.DocumentsDock = ctrl
         Me.DocumentsDock.ApplyStyleSheetSkin(Me)
@@ -30,8 +29,7 @@ Partial Public Class hosts_folder_aspx
         ctrl.CssClass = "rdDisabled"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "border: 0px;")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 25725, 13281, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -58,7 +56,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlZone3() As Telerik.Web.UI.RadDockZone
         Dim ctrl As Telerik.Web.UI.RadDockZone
-        Dim result As Telerik.Web.UI.RadDockZone
         ctrl = New Telerik.Web.UI.RadDockZone()
         Me.Zone3 = ctrl
         Me.Zone3.ApplyStyleSheetSkin(Me)
@@ -70,8 +67,7 @@ Partial Public Class hosts_folder_aspx
         Me.__BuildControl__control74(ctrl.Controls)
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 25447, 13615, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -83,11 +79,9 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control139() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39062, 30, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -99,7 +93,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlRadDockColumn1() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Me.RadDockColumn1 = ctrl
         Me.RadDockColumn1.ID = "RadDockColumn1"
@@ -111,8 +104,7 @@ Partial Public Class hosts_folder_aspx
         __parser.AddParsedSubObject(Me.__BuildControlZone3)
         __parser.AddParsedSubObject(Me.__BuildControl__control139)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 12384, 26713, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -124,11 +116,9 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control140() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39097, 32, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -140,11 +130,9 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control141() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39197, 34, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -156,12 +144,10 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control144() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
         ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39818, 46, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -173,7 +159,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control145() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                                 " & _
             "<fieldset style=""width: 100%; min-height: 253px; padding: 0;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -183,8 +168,7 @@ Partial Public Class hosts_folder_aspx
             "<div style=""padding: 5px 10px 5px 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                                            ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39936, 406, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -196,14 +180,12 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlFolderGuide() As Global.System.Web.UI.WebControls.Label
         Dim ctrl As Global.System.Web.UI.WebControls.Label
-        Dim result As Global.System.Web.UI.WebControls.Label
         ctrl = New Global.System.Web.UI.WebControls.Label()
         Me.FolderGuide = ctrl
         Me.FolderGuide.ApplyStyleSheetSkin(Me)
         Me.FolderGuide.ID = "FolderGuide"
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40342, 55, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -215,7 +197,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control146() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                                         " & _
             "</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -226,8 +207,7 @@ Partial Public Class hosts_folder_aspx
             "<div style=""margin-top: 8px; margin-bottom: 10px; height: 20px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                                    ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40397, 349, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -239,11 +219,9 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control147() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         ctrl = New System.Web.UI.LiteralControl("Edit Guide")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40841, 10, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -255,7 +233,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlEditGuideButton() As Global.System.Web.UI.WebControls.LinkButton
         Dim ctrl As Global.System.Web.UI.WebControls.LinkButton
-        Dim result As Global.System.Web.UI.WebControls.LinkButton
         ctrl = New Global.System.Web.UI.WebControls.LinkButton()
         Me.EditGuideButton = ctrl
         Me.EditGuideButton.ApplyStyleSheetSkin(Me)
@@ -265,8 +242,7 @@ Partial Public Class hosts_folder_aspx
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
         __parser.AddParsedSubObject(Me.__BuildControl__control147)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40746, 122, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -278,15 +254,13 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control148() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                                " & _
             "</div>" & _
             "                                                                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                            ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 40868, 194, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -298,7 +272,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlFolderGuide_Div() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.FolderGuide_Div = ctrl
         ctrl.TemplateControl = Me
@@ -311,8 +284,7 @@ Partial Public Class hosts_folder_aspx
         __parser.AddParsedSubObject(Me.__BuildControlEditGuideButton)
         __parser.AddParsedSubObject(Me.__BuildControl__control148)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39864, 1204, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -324,12 +296,10 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control149() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
         ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 41068, 42, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -368,7 +338,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlFolderGuidesDock() As Global.Telerik.Web.UI.RadDock
         Dim ctrl As Global.Telerik.Web.UI.RadDock
-        Dim result As Global.Telerik.Web.UI.RadDock
         ctrl = New Global.Telerik.Web.UI.RadDock()
         Me.FolderGuidesDock = ctrl
         Me.FolderGuidesDock.ApplyStyleSheetSkin(Me)
@@ -383,8 +352,7 @@ Partial Public Class hosts_folder_aspx
         ctrl.CssClass = "rdDisabled"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "border: 0px;")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39530, 1654, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -411,7 +379,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlZone2() As Global.Telerik.Web.UI.RadDockZone
         Dim ctrl As Global.Telerik.Web.UI.RadDockZone
-        Dim result As Global.Telerik.Web.UI.RadDockZone
         ctrl = New Global.Telerik.Web.UI.RadDockZone()
         Me.Zone2 = ctrl
         Me.Zone2.ApplyStyleSheetSkin(Me)
@@ -422,8 +389,7 @@ Partial Public Class hosts_folder_aspx
         CType(Me.Zone2, System.Web.UI.IAttributeAccessor).SetAttribute("style", "vertical-align: top; z-index: 30 !important;")
         Me.__BuildControl__control142(ctrl.Controls)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 39231, 2009, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -435,13 +401,11 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control150() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 41240, 68, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -453,12 +417,10 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control153() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
         ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 41896, 46, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -470,7 +432,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control154() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                                " & _
             "<div class=""homePageTitle"" style=""height: 32px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -478,8 +439,7 @@ Partial Public Class hosts_folder_aspx
             "<div class=""HomePageHeader"" style=""height: 27px !important; padding-top: 5px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                                        ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42061, 292, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -491,7 +451,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlImage1() As Global.System.Web.UI.WebControls.Image
         Dim ctrl As Global.System.Web.UI.WebControls.Image
-        Dim result As Global.System.Web.UI.WebControls.Image
         ctrl = New Global.System.Web.UI.WebControls.Image()
         Me.Image1 = ctrl
         Me.Image1.ApplyStyleSheetSkin(Me)
@@ -500,8 +459,7 @@ Partial Public Class hosts_folder_aspx
         Me.Image1.ImageAlign = Global.System.Web.UI.WebControls.ImageAlign.Baseline
         CType(Me.Image1, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "padding-left: 3px;")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42353, 131, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -513,7 +471,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control155() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;External Links" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                                    " & _
             "</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -521,8 +478,7 @@ Partial Public Class hosts_folder_aspx
             "</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                                ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42484, 188, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -534,11 +490,9 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control156() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 42733, 54, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -550,12 +504,10 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control161() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                                    ")
         ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 43599, 70, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -567,7 +519,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control166() As Global.Telerik.Web.UI.RadMenuItem
         Dim ctrl As Global.Telerik.Web.UI.RadMenuItem
-        Dim result As Global.Telerik.Web.UI.RadMenuItem
         ctrl = New Global.Telerik.Web.UI.RadMenuItem()
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.FocusedCssClass = "BaseColor"
@@ -575,8 +526,7 @@ Partial Public Class hosts_folder_aspx
         ctrl.ImageUrl = "~/images/black-delete-16.png"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 44694, 130, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -588,7 +538,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control167() As Global.Telerik.Web.UI.RadMenuItem
         Dim ctrl As Global.Telerik.Web.UI.RadMenuItem
-        Dim result As Global.Telerik.Web.UI.RadMenuItem
         ctrl = New Global.Telerik.Web.UI.RadMenuItem()
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.FocusedCssClass = "BaseColor"
@@ -596,8 +545,7 @@ Partial Public Class hosts_folder_aspx
         ctrl.ImageUrl = "~/images/black-edit-16.png"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "cursor: pointer;")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 44910, 137, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -629,7 +577,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control164() As Global.Telerik.Web.UI.RadMenuItem
         Dim ctrl As Global.Telerik.Web.UI.RadMenuItem
-        Dim result As Global.Telerik.Web.UI.RadMenuItem
         ctrl = New Global.Telerik.Web.UI.RadMenuItem()
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.GroupSettings.OffsetY = 2
@@ -642,8 +589,7 @@ Partial Public Class hosts_folder_aspx
         ctrl.Value = "RootMenu"
         Me.__BuildControl__control165(ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 44229, 1092, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -670,7 +616,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control162() As Global.Telerik.Web.UI.RadMenu
         Dim ctrl As Global.Telerik.Web.UI.RadMenu
-        Dim result As Global.Telerik.Web.UI.RadMenu
         ctrl = New Global.Telerik.Web.UI.RadMenu()
         ctrl.TemplateControl = Me
         ctrl.ApplyStyleSheetSkin(Me)
@@ -687,8 +632,7 @@ Partial Public Class hosts_folder_aspx
         Me.__BuildControl__control163(ctrl.Items)
         AddHandler ctrl.ItemClick, New Telerik.Web.UI.RadMenuEventHandler(AddressOf Me.RadMenu2_ItemClick)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 43669, 1822, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -700,12 +644,10 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control168() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        Dim result As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                                ")
         ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 45491, 66, True})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -744,7 +686,6 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control159() As Global.Telerik.Web.UI.GridTemplateColumn
         Dim ctrl As Global.Telerik.Web.UI.GridTemplateColumn
-        Dim result As Global.Telerik.Web.UI.GridTemplateColumn
         ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
         ctrl.ItemTemplate = New Global.System.Web.UI.CompiledBindableTemplateBuilder(AddressOf Me.__BuildControl__control160, Nothing)
         ctrl.UniqueName = "ActionsColumn"
@@ -754,8 +695,7 @@ Partial Public Class hosts_folder_aspx
         ctrl.ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Left
         ctrl.HeaderStyle.Width = New Global.System.Web.UI.WebControls.Unit(60, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.ItemStyle.Width = New Global.System.Web.UI.WebControls.Unit(60, Global.System.Web.UI.WebControls.UnitType.Pixel)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     '''<summary>
@@ -767,13 +707,11 @@ Partial Public Class hosts_folder_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control171() As Global.System.Web.UI.DataBoundLiteralControl
         Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
-        Dim result As Global.System.Web.UI.DataBoundLiteralControl
         ctrl = New Global.System.Web.UI.DataBoundLiteralControl(1, 1)
         ctrl.TemplateControl = Me
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control171
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 46113, 19, False})
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control171(ByVal sender As Object, ByVal e As Global.System.EventArgs)

@@ -12,13 +12,7 @@ Partial Public Class hosts_folder_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control57() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                                                : " & vbCrLf & "                                                                            </td>" & vbCrLf & "                                                                            <td style=""height: 20px; vertical-align: top;"">" & vbCrLf & "                                                                                ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 21901
-        traceData(3) = 374
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 21901, 374, True})
         Return ctrl
     End Function
 
@@ -28,26 +22,14 @@ Partial Public Class hosts_folder_aspx
         DatabaseServer = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "DatabaseServer"
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 22275
-        traceData(3) = 58
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 22275, 58, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control58() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                                        </tr>" & vbCrLf & "                                                                    </table>" & vbCrLf & "                                                                </td>" & vbCrLf & "                                                            </tr>" & vbCrLf & "                                                        </table>" & vbCrLf & "                                                        <table style=""border: 0; padding-left: 3px; margin-top: -3px;"">" & vbCrLf & "                                                            <tr>" & vbCrLf & "                                                                <td style=""width: 160px; vertical-align: top;"">" & vbCrLf & "                                                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 22333
-        traceData(3) = 731
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 22333, 731, True})
         Return ctrl
     End Function
 
@@ -59,26 +41,14 @@ Partial Public Class hosts_folder_aspx
         ctrl.ID = "Label15"
         ctrl.Text = "Operating Systems"
         ctrl.ForeColor = System.Drawing.Color.Black
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 23064
-        traceData(3) = 94
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 23064, 94, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control59() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                                    : " & vbCrLf & "                                                                </td>" & vbCrLf & "                                                                <td style=""vertical-align: top;"">" & vbCrLf & "                                                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 23158
-        traceData(3) = 312
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 23158, 312, True})
         Return ctrl
     End Function
 
@@ -88,39 +58,21 @@ Partial Public Class hosts_folder_aspx
         OperatingSystem = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "OperatingSystem"
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 23470
-        traceData(3) = 59
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 23470, 59, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control60() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                                </td>" & vbCrLf & "                                                            </tr>" & vbCrLf & "                                                        </table>" & vbCrLf & "                                                     </div>" & vbCrLf & "                                                </fieldset>" & vbCrLf & vbCrLf & "                                                <div style=""margin-top: 8px; margin-bottom: 10px;"">" & vbCrLf & "                                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 23529
-        traceData(3) = 483
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 23529, 483, True})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control61() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("View Permissions")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24113
-        traceData(3) = 16
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24113, 16, True})
         Return ctrl
     End Function
 
@@ -135,26 +87,14 @@ Partial Public Class hosts_folder_aspx
         Dim content As LiteralControl = __BuildControl__control61()
         Dim accessor As IParserAccessor = ctrl
         accessor.AddParsedSubObject(content)
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24012
-        traceData(3) = 134
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24012, 134, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control62() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("&nbsp;|&nbsp;")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24209
-        traceData(3) = 13
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24209, 13, True})
         Return ctrl
     End Function
 
@@ -167,39 +107,21 @@ Partial Public Class hosts_folder_aspx
         Dim content As LiteralControl = __BuildControl__control62()
         Dim accessor As IParserAccessor = ctrl
         accessor.AddParsedSubObject(content)
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24146
-        traceData(3) = 82
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24146, 82, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control63() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24228
-        traceData(3) = 54
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24228, 54, True})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control64() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("Edit Properties")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24382
-        traceData(3) = 15
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24382, 15, True})
         Return ctrl
     End Function
 
@@ -214,39 +136,21 @@ Partial Public Class hosts_folder_aspx
         Dim content As LiteralControl = __BuildControl__control64()
         Dim accessor As IParserAccessor = ctrl
         accessor.AddParsedSubObject(content)
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24282
-        traceData(3) = 132
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24282, 132, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control65() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "                                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24414
-        traceData(3) = 67
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24414, 67, True})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control66() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("Add Hosts to Folder")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24575
-        traceData(3) = 19
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24575, 19, True})
         Return ctrl
     End Function
 
@@ -261,39 +165,21 @@ Partial Public Class hosts_folder_aspx
         Dim content As LiteralControl = __BuildControl__control66()
         Dim accessor As IParserAccessor = ctrl
         accessor.AddParsedSubObject(content)
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24481
-        traceData(3) = 130
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24481, 130, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control67() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "                                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24611
-        traceData(3) = 67
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24611, 67, True})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control68() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("Remove All Hosts from Folder")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24826
-        traceData(3) = 28
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24826, 28, True})
         Return ctrl
     End Function
 
@@ -309,39 +195,21 @@ Partial Public Class hosts_folder_aspx
         Dim content As LiteralControl = __BuildControl__control68()
         Dim accessor As IParserAccessor = ctrl
         accessor.AddParsedSubObject(content)
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24678
-        traceData(3) = 193
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24678, 193, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control69() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "                                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24871
-        traceData(3) = 67
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24871, 67, True})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control70() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("Delete Folder")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 25069
-        traceData(3) = 13
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 25069, 13, True})
         Return ctrl
     End Function
 
@@ -357,26 +225,14 @@ Partial Public Class hosts_folder_aspx
         Dim content As LiteralControl = __BuildControl__control70()
         Dim accessor As IParserAccessor = ctrl
         accessor.AddParsedSubObject(content)
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 24938
-        traceData(3) = 161
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24938, 161, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control71() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                </div>" & vbCrLf & "                                            ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 25099
-        traceData(3) = 102
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 25099, 102, True})
         Return ctrl
     End Function
 
@@ -500,13 +356,7 @@ Partial Public Class hosts_folder_aspx
         accessor.AddParsedSubObject(deleteButtonControl)
         Dim control71 As LiteralControl = __BuildControl__control71()
         accessor.AddParsedSubObject(control71)
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 13082
-        traceData(3) = 12125
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 13082, 12125, False})
         Return ctrl
     End Function
 
@@ -514,13 +364,7 @@ Partial Public Class hosts_folder_aspx
     Private Function __BuildControl__control72() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                        ")
         ctrl.TemplateControl = Me
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 25207
-        traceData(3) = 42
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 25207, 42, True})
         Return ctrl
     End Function
 
@@ -555,13 +399,7 @@ Partial Public Class hosts_folder_aspx
         ctrl.AllowedZones = zones
         ctrl.CssClass = "rdDisabled"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "border: 0px;")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 12764
-        traceData(3) = 12559
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 12764, 12559, False})
         Return ctrl
     End Function
 
@@ -582,26 +420,14 @@ Partial Public Class hosts_folder_aspx
         ctrl.BorderStyle = System.Web.UI.WebControls.BorderStyle.None
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "z-index: 30 !important;")
         __BuildControl__control35(ctrl.Controls)
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 12486
-        traceData(3) = 12893
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 12486, 12893, False})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control73() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                " & vbCrLf & "                                ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 25379
-        traceData(3) = 68
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 25379, 68, True})
         Return ctrl
     End Function
 
@@ -609,26 +435,14 @@ Partial Public Class hosts_folder_aspx
     Private Function __BuildControl__control76() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                            ")
         ctrl.TemplateControl = Me
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 26014
-        traceData(3) = 46
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 26014, 46, True})
         Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control77() As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                                <div class=""homePageTitle"" style=""height: 32px;"">" & vbCrLf & "                                                    <div class=""HomePageHeader"" style=""height: 27px !important; padding-top: 5px;"">" & vbCrLf & "                                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 26130
-        traceData(3) = 286
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 26130, 286, True})
         Return ctrl
     End Function
 End Class
