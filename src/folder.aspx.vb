@@ -394,9 +394,9 @@ Partial Class hosts_folder
     Protected Sub RadMenu1_ItemClick(ByVal sender As Object, ByVal e As RadMenuEventArgs)
         Dim strItemValue As String = e.Item.Value.ToString()
         Dim words As String() = strItemValue.Split(New Char() {"¿"c})
-        Dim OptioinSelected As String = e.Item.Text
+        Dim OptionSelected As String = e.Item.Text
 
-        Select Case OptioinSelected
+        Select Case OptionSelected
 
             Case "Download Document"
                 Session("DocumentID") = words(0)
@@ -428,9 +428,9 @@ Partial Class hosts_folder
     Protected Sub RadMenu2_ItemClick(ByVal sender As Object, ByVal e As RadMenuEventArgs)
         Dim strItemValue As String = e.Item.Value.ToString()
         Dim words As String() = strItemValue.Split(New Char() {"¿"c})
-        Dim OptioinSelected As String = e.Item.Text
+        Dim OptionSelected As String = e.Item.Text
 
-        Select Case OptioinSelected
+        Select Case OptionSelected
 
             Case "Edit Properties"
                 Session("ExternalLinkID") = words(0)
@@ -614,7 +614,7 @@ Partial Class hosts_folder
         Response.Redirect("editfolder.aspx?ScreenWidth=" & Request.QueryString("ScreenWidth"))
     End Sub
 
-    Protected Sub EdiGuideButton_Click(sender As Object, e As EventArgs) Handles EditGuideButton.Click
+    Protected Sub EditGuideButton_Click(sender As Object, e As EventArgs) Handles EditGuideButton.Click
         Session("NavigatedFrom") = ""
         Response.Redirect("editfolder.aspx?EditGuide=True&ScreenWidth=" & Request.QueryString("ScreenWidth"))
     End Sub
@@ -794,7 +794,7 @@ Partial Class hosts_folder
     End Sub
 
     Private Sub RemoveHostsButton_Click(sender As Object, e As EventArgs) Handles RemoveHostsButton.Click
-        Host.RemoteAllHostsFromFolder(Session("HostID"))
+        Host.RemoveAllHostsFromFolder(Session("HostID"))
     End Sub
 
     Private Sub DeleteButton_Click(sender As Object, e As EventArgs) Handles DeleteButton.Click

@@ -14,7 +14,7 @@ Namespace Passwordstate
                                   "OperatingSystem, DatabaseServerType, Guide FROM HostFolders WHERE HostID = ?", HostID)
         End Function
 
-        Public Shared Sub RemoteAllHostsFromFolder(HostID As Object)
+        Public Shared Sub RemoveAllHostsFromFolder(HostID As Object)
             Database.Execute("DELETE FROM HostFolderMembers WHERE HostID = ?", HostID)
         End Sub
 
